@@ -14,7 +14,7 @@ Public Class Form1
         End Try
 
         If Remote Is Nothing Then
-            MsgBox("Please start DVBViewer first!", 16, "Warning")
+            MsgBox("Please start DVBViewer first!", MsgBoxStyle.Critical, "Warning")
         Else
             connect = True
             ' "MyComDemo" should be a valid description for a remote device in your user.xml file (see Inisitup.cpp)
