@@ -47,8 +47,7 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button12.Click
         ' Only buttons whose Tag holds the command text may use this handler. The digit buttons
         ' carry "0" to "9".
-        Dim sender2 As System.Windows.Forms.Button = sender
-        Send(sender2.Tag)
+        Send(sender.Tag)
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
